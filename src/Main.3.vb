@@ -7,6 +7,70 @@ Partial Public Class Main
     Dim ur3() As String
     Dim ur4() As String
     Dim urk As Integer
+    ' The table of irregular verbs: infinitive, er-form, preterite and participle. The first 18
+    ' lines take sein in the perfect (verbp2), worden and gewesen among them.
+    Dim sfverb As String = "Data/verb.txt"
+    Dim sverb As String = Join(New String() {"sein ist war gewesen", "werden wird wurde geworden", "worden worden worden worden", "gewesen gewesen gewesen gewesen", _
+        "bleiben bleibt blieb geblieben", "gehen geht ging gegangen", "kommen kommt kam gekommen", "fahren faehrt fuhr gefahren", "fliegen fliegt flog geflogen", _
+        "laufen laeuft lief gelaufen", "fallen faellt fiel gefallen", "steigen steigt stieg gestiegen", "sterben stirbt starb gestorben", "wachsen waechst wuchs gewachsen", _
+        "schwimmen schwimmt schwamm geschwommen", "springen springt sprang gesprungen", "reisen reist reiste gereist", "wandern wandert wanderte gewandert", _
+        "haben hat hatte gehabt", "muessen muss musste gemusst", "koennen kann konnte gekonnt", "wollen will wollte gewollt", "sollen soll sollte gesollt", _
+        "duerfen darf durfte gedurft", "moegen mag mochte gemocht", "moechten moechte mochte gemocht", "wissen weiss wusste gewusst", "essen isst ass gegessen", _
+        "trinken trinkt trank getrunken", "geben gibt gab gegeben", "nehmen nimmt nahm genommen", "sehen sieht sah gesehen", "lesen liest las gelesen", _
+        "sprechen spricht sprach gesprochen", "helfen hilft half geholfen", "finden findet fand gefunden", "schlafen schlaeft schlief geschlafen", _
+        "tragen traegt trug getragen", "schreiben schreibt schrieb geschrieben", "stehen steht stand gestanden", "sitzen sitzt sass gesessen", "liegen liegt lag gelegen", _
+        "bringen bringt brachte gebracht", "denken denkt dachte gedacht", "kennen kennt kannte gekannt", "beginnen beginnt begann begonnen", _
+        "verstehen versteht verstand verstanden", "vergessen vergisst vergass vergessen", "heissen heisst hiess geheissen", "scheinen scheint schien geschienen", _
+        "tun tut tat getan"}, vbCrLf)
+
+    Private Sub uberall()
+        Dim zeilen() As String
+        Tryfile(sfverb, sverb)
+        zeilen = System.IO.File.ReadAllLines(sfverb)
+        urk = zeilen.Length - 1
+        ReDim ur1(urk), ur2(urk), ur3(urk), ur4(urk)
+        For I As Integer = 0 To urk
+            s = Split(zeilen(I), " ")
+            ur1(I) = s(0) : ur2(I) = s(1) : ur3(I) = s(2) : ur4(I) = s(3)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mode 1 gives the prefix ("" if none), mode 2 the rest without the infinitive ending, and
+    ''' mode 3 1 for a separable prefix, 2 for an inseparable one and 0 for none. A prefix counts
+    ''' only where the rest keeps at least three letters.
+    ''' </summary>
+    Private Function verbentrenn(ByVal verb As String, ByVal mode As Integer)
+        ' 0-18 可分, 19-23 可分 unless trenn is ticked, 24-31 不可分. A longer prefix stands before
+        ' a shorter one it begins with (zurueck before zu, bei before be).
+        Dim vor() As String = {"ab", "an", "auf", "aus", "bei", "ein", "fest", "fort", "her", "hin", "los", "mit", "nach", "vor", "weg", "weiter", "zurueck", "zusammen", "zu", _
+            "durch", "ueber", "um", "unter", "wieder", "be", "emp", "ent", "er", "ge", "miss", "ver", "zer"}
+        Dim rest As String = verb
+        Dim vorsilbe As String = ""
+        Dim art As Integer = 0
+        If rest.EndsWith("en") Then
+            rest = rest.Substring(0, rest.Length - 2)
+        ElseIf rest.EndsWith("n") Then
+            rest = rest.Substring(0, rest.Length - 1)
+        End If
+        For I As Integer = 0 To vor.Length - 1
+            If rest.StartsWith(vor(I)) And rest.Length - vor(I).Length >= 3 Then
+                vorsilbe = vor(I)
+                rest = rest.Substring(vorsilbe.Length)
+                art = 1
+                If I > 23 Or (I > 18 And trenn.Checked) Then art = 2
+                Exit For
+            End If
+        Next
+        Select Case mode
+            Case 1
+                Return vorsilbe
+            Case 2
+                Return rest
+            Case Else
+                Return art
+        End Select
+    End Function
 
     Private Sub ubersatz(ByVal verb As String)
         uberall()
@@ -121,9 +185,9 @@ Partial Public Class Main
             End If
         End If
 
-        ' This only runs without haben, because the haben branch has already renamed "werden" to
-        ' "worden".
-        If passiver = "werden" Then
+        ' This only runs without haben, because the haben branch has already renamed "werden" and
+        ' "sein" to "worden" and "gewesen".
+        If passiver = "werden" Or passiver = "sein" Then
             verba = verbp2(verb, 1)
 
         End If
@@ -149,6 +213,7 @@ Partial Public Class Main
         tempI = verbentrenn(verb, 1)
         tempII = verbentrenn(verb, 2)
         vorbearbeitung3 = verbentrenn(verb, 3)
+        verbvor.Text = Choose(vorbearbeitung3 + 1, "", tempI & " 可分", tempI & " 不可分")
         ' This only applies when no auxiliary or modal was added and verbentrenn reports a
         ' separable split. Part 1 goes to vbend and part 2 gets its infinitive ending back. Part 2
         ' needs at least two letters.
@@ -194,12 +259,12 @@ Partial Public Class Main
         If mode = 1 Then
             ' ur1 and ur4 must have at least urk+1 entries. If several entries match, the last one
             ' wins.
+            verbp2 = ""
             For I As Integer = 0 To urk
                 If Verb = ur1(I) Then verbp2 = ur4(I)
             Next
-            ' An entry whose ur4 equals the verb itself counts as no match and falls through to
-            ' the built form.
-            If verbp2 = Verb Then
+            ' Without a matching entry the participle is built.
+            If verbp2 = "" Then
                 verbp2 = ""
                 ' verbentrenn part 3 decides where "ge" goes: 1 puts it after the prefix, 2 leaves
                 ' it out, and anything else puts it in front.
@@ -233,12 +298,16 @@ Partial Public Class Main
         Dim findI, fin As Boolean
         Dim vt1i, vt2i As Object
         Dim tempII As Integer
+        Dim eigen, praet As String
+        Dim schwach As Boolean
+        ' uber7in leaves person 1 of mode 5 with the bare stem: "machen" gives "mach".
+        Dim stamm As String = uber7in(verb, 5, 1)
         uber7 = verb
         findI = False
         fin = False
-        ' And binds tighter than Or: this matches a final t or d, an m after t or d, or an n after
-        ' f. Or does not short-circuit, so verb needs at least two characters.
-        If verb(verb.Length - 1) = "t" Or verb(verb.Length - 1) = "d" Or verb(verb.Length - 1) = "m" And (verb(verb.Length - 2) = "t" Or verb(verb.Length - 2) = "d") Or verb(verb.Length - 1) = "n" And verb(verb.Length - 2) = "f" Then
+        ' An e-stem ends in t or d, in m after t or d, or in n after f: arbeit-, find-, atm-,
+        ' oeffn-.
+        If stamm.EndsWith("t") Or stamm.EndsWith("d") Or stamm.EndsWith("tm") Or stamm.EndsWith("dm") Or stamm.EndsWith("fn") Then
             fin = 1
         End If
 
@@ -251,23 +320,66 @@ Partial Public Class Main
             End If
         Next
 
+        ' sein, haben and werden have their own forms, a group of five per mode.
+        eigen = ""
         Select Case verb
             Case "sein"
+                eigen = "bin bist ist sind seid/sei seiest sei seien seiet/war warst war waren wart/waere waerest waere waeren waeret"
             Case "haben"
+                eigen = "habe hast hat haben habt/habe habest habe haben habet/hatte hattest hatte hatten hattet/haette haettest haette haetten haettet"
             Case "werden"
+                eigen = "werde wirst wird werden werdet/werde werdest werde werden werdet/wurde wurdest wurde wurden wurdet/wuerde wuerdest wuerde wuerden wuerdet"
             Case Else
                 Select Case mode
                     Case 1
-
+                        ' wir, sie and Sie take the infinitive. A table verb whose er-form has no
+                        ' final t builds ich, du and er on that form (muss, musst, muss); another
+                        ' takes its er-form for er and builds du from it (faehrt, faehrst).
+                        If person = 4 Then
+                        ElseIf findI AndAlso Not vt1i.EndsWith("t") And person < 4 Then
+                            uber7 = uber7in(vt1i & "en", 5, person)
+                        ElseIf findI And person = 3 Then
+                            uber7 = vt1i
+                        ElseIf findI And person = 2 Then
+                            uber7 = uber7in(vt1i.Substring(0, vt1i.Length - 1) & "en", 5, 2)
+                        ElseIf fin And person > 1 Then
+                            ' An e-stem takes -est in du and -et in er and ihr.
+                            uber7 = uber7in(verb, 4, IIf(person = 2, 2, 5))
+                        Else
+                            uber7 = uber7in(verb, 1, person)
+                        End If
                     Case 2
-
-                    Case 3
-                    Case 4
+                        If person <> 4 Then uber7 = uber7in(verb, 4, person)
+                    Case 3, 4
+                        ' The preterite comes from the table, else from the stem and -te (-ete after
+                        ' an e-stem). One ending in e is weak and loses that e here.
+                        If findI Then praet = vt2i Else praet = stamm & IIf(fin, "ete", "te")
+                        schwach = praet.EndsWith("e")
+                        If schwach Then praet = praet.Substring(0, praet.Length - 1)
+                        ' Konjunktiv II puts the umlaut on the first a, o or u of a strong table
+                        ' preterite, and of a weak one only where the infinitive has an umlaut.
+                        If mode = 4 And findI And (Not schwach Or InStr(verb, "ae") + InStr(verb, "oe") + InStr(verb, "ue") > 0) Then
+                            For I As Integer = 0 To praet.Length - 1
+                                If praet(I) = "a" Or praet(I) = "o" Or praet(I) = "u" Then
+                                    praet = praet.Insert(I + 1, "e")
+                                    Exit For
+                                End If
+                            Next
+                        End If
+                        ' A strong preterite takes the bare stem in ich and er, with -et in ihr
+                        ' after t or d (fandet); the rest takes the -e- endings (machte, kaeme).
+                        If mode = 3 And Not schwach Then
+                            uber7 = uber7in(praet & "en", IIf(praet.EndsWith("t") Or praet.EndsWith("d"), 6, 5), person)
+                        Else
+                            uber7 = uber7in(praet & "en", 4, person)
+                        End If
                     Case 5
                     Case 6
                 End Select
         End Select
+        If eigen <> "" And mode >= 1 And mode <= 4 Then uber7 = Split(Split(eigen, "/")(mode - 1), " ")(person - 1)
         Return uber7
+
     End Function
 
     Private Function uber7in(ByVal verb As String, ByVal mode As Integer, ByVal person As Integer)
@@ -338,7 +450,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw + "e"
                     Case 2
-                        verb = verbw + "e" + ee
+                        verb = verbw + "est"
                     Case 3
                         verb = verbw + "e"
                     Case 4
@@ -374,7 +486,8 @@ Partial Public Class Main
                         verb = verbw + "et"
                 End Select
         End Select
-        Return uber7in
+        Return verb
     End Function
+
 
 End Class

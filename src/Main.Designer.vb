@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Main
     Inherits System.Windows.Forms.Form
 
@@ -926,7 +927,7 @@ Partial Class Main
         'vcmdl
         '
         Me.vcmdl.FormattingEnabled = True
-        Me.vcmdl.Items.AddRange(New Object() {"muessen", "wollen", "sollen", "koennen", "druefen", "moechten", "moegen"})
+        Me.vcmdl.Items.AddRange(New Object() {"muessen", "wollen", "sollen", "koennen", "duerfen", "moechten", "moegen"})
         Me.vcmdl.Location = New System.Drawing.Point(695, 213)
         Me.vcmdl.Name = "vcmdl"
         Me.vcmdl.Size = New System.Drawing.Size(143, 20)

@@ -32,10 +32,13 @@ Partial Public Class Main
     Friend WithEvents Dict As System.Windows.Forms.Button
     Friend WithEvents List As System.Windows.Forms.ListBox
 #End Region
+    ' The help file; its default is the help text the form carries in Main.resx.
+    Dim sfhelp As String = "Data/help.txt"
+    Dim shelp As String = New System.ComponentModel.ComponentResourceManager(GetType(Main)).GetString("Help.Text")
+
     Private Sub TabPage4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage4.Click
         Tryfile(sfhelp, shelp)
-        ' ASCII decoding turns every byte above 127 into "?".
-        Dim enc As System.Text.Encoding = New System.Text.ASCIIEncoding
+        Dim enc As System.Text.Encoding = New System.Text.UTF8Encoding
         Help.Text = FileIO.FileSystem.ReadAllText(sfhelp, enc)
     End Sub
 
@@ -57,6 +60,9 @@ Partial Public Class Main
         FolderBrowserDialog1.SelectedPath = My.Computer.FileSystem.CurrentDirectory
         FolderBrowserDialog1.ShowDialog()
     End Sub
+
+    ' False: rows are the cases; True: rows are the genders (see output).
+    Dim textcg As Boolean
 
     ''' <summary>
     ''' Transposes the 5x5 grid: aXY swaps with aYX, and the diagonal stays put. textcg flips on
@@ -106,14 +112,14 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Creates the file with default content s when it is missing. The folder created is always
-    ''' "Data" under the current directory, whatever folder f names.
+    ''' Creates the file, and its folder, with default content s when it is missing. The file is
+    ''' written as UTF-8 without a byte order mark, which LineInput would read as text.
     ''' </summary>
     Private Sub Tryfile(ByVal f, ByVal s)
         If Not FileIO.FileSystem.FileExists(f) Then
             MsgBox("没有找到文件：" & f & "！")
-            FileIO.FileSystem.CreateDirectory("Data")
-            FileIO.FileSystem.WriteAllText(f, s, False)
+            FileIO.FileSystem.CreateDirectory(FileIO.FileSystem.GetFileInfo(f).DirectoryName)
+            FileIO.FileSystem.WriteAllText(f, s, False, New System.Text.UTF8Encoding(False))
         End If
     End Sub
 
@@ -121,7 +127,7 @@ Partial Public Class Main
         Dim out As String = ""
         If Not Non.Length = 0 Then
             out = UCase(Non(0))
-            For s = 1 To Non.Length - 1
+            For s As Integer = 1 To Non.Length - 1
                 out = out & Non(s)
             Next
         End If
@@ -134,7 +140,7 @@ Partial Public Class Main
         Dim u As String
         Dim out As String = ""
         If Not Word.Length = 0 Then
-            For s = 0 To Word.Length - 1
+            For s As Integer = 0 To Word.Length - 1
                 Select Case Word(s)
                     Case "ä"c
                         u = "ae"
@@ -169,6 +175,12 @@ Partial Public Class Main
     ''' Guesses the article from the noun's ending. Returns "d??" when no rule matches. Also writes
     ''' the matched ending to the noend label whose text equals the word.
     ''' </summary>
+    ' Rule files: a regular rule is "ending article", a special rule "article ending".
+    Dim sfreg As String = "Data/reg.txt"
+    Dim sfspe As String = "Data/spe.txt"
+    Dim sreg As String = Join(New String() {"e die", "el der", "en der", "er der", "ig der", "ik die", "ei die", "or der", "um das", "ung die", "ion die", "tum das"}, vbCrLf)
+    Dim sspe As String = Join(New String() {"die heit", "die keit", "die schaft", "die taet", "das chen", "das lein", "der ling", "das ment", "der ismus", "das Buch", "der Herr", "der Student", "der Mensch", "der Kollege", "der Name", "das Herz"}, vbCrLf)
+
     Private Function Transnon(ByVal Nonmen As String) As String
         Dim k, r, c As String
         Dim To_reg As Boolean = True
