@@ -379,7 +379,6 @@ Partial Public Class Main
         End Select
         If eigen <> "" And mode >= 1 And mode <= 4 Then uber7 = Split(Split(eigen, "/")(mode - 1), " ")(person - 1)
         Return uber7
-
     End Function
 
     Private Function uber7in(ByVal verb As String, ByVal mode As Integer, ByVal person As Integer)
@@ -489,5 +488,5 @@ Partial Public Class Main
         Return verb
     End Function
 
-
 End Class
+
