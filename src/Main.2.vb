@@ -111,9 +111,9 @@ Partial Public Class Main
         Dim temp As String = ""
         ' The number of adjectives comes from the form fields adj1, adj2 and adj3, not from Ad1 to
         ' Ad3. Each deeper If overwrites temp with a longer phrase, and adj3 is read only when
-        ' adj2 is filled. If adj1 is empty or "/", the result stays "", so neither the article nor
-        ' the noun is produced.
+        ' adj2 is filled. If adj1 is empty or "/", the result is the article and the noun alone.
         If Not pltf Then '非阳性条件下
+            temp = Transadd(mnf, NAD, BUO) & Transnonmen(Non, mnf, NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' Transadd returns either "" or an article that already ends in a space, so only
                 ' the adjectives and the noun need separators. For example, Mann, alt, der, N and
@@ -127,6 +127,7 @@ Partial Public Class Main
                 End If
             End If
         Else
+            temp = Transadd("pl", NAD, BUO) & Transnonmen(Non, "pl", NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' The plural passes "pl" to all three helpers, so the gender in mnf has no effect
                 ' here.
@@ -398,32 +399,28 @@ Partial Public Class Main
             '如果不是人名就按照非序素变格规则走
             Select Case mnf
                 Case "pl"
-                    ' For a plural non-weak noun, only the dative changes: "Kinder" ends in r and
-                    ' becomes "Kindern". A singular with die never changes. With der or das the
-                    ' genitive adds s or es: "Mann" gives "Mannes" and "Auto" gives "Autos".
-                    If NAD = "D" Then non += temp & "n"
+                    ' For a plural non-weak noun, only the dative changes, unless it already ends
+                    ' in n or s: "Kinder" ends in r and becomes "Kindern", "Frauen" stays. A
+                    ' singular with die never changes. With der or das the genitive adds s or es:
+                    ' "Mann" gives "Mannes" and "Auto" gives "Autos".
+                    If NAD = "D" And Not (non.EndsWith("n") Or non.EndsWith("s")) Then non += temp & "n"
                 Case "die"
                 Case Else
                     If NAD = "G" Then non += temp & "s"
             End Select
         Else
             '如若是人名,特殊对待
-            Select Case non
-                ' This changes the form: the base form is compared with the four noun boxes, and
-                ' the first match gets the weak mark. It runs on every call.
-                Case Nomen1.Text
-                    nr1.Text = "弱"
-                Case Nomen2.Text
-                    nr2.Text = "弱"
-                Case Nomen3.Text
-                    nr3.Text = "弱"
-                Case Nomen4.Text
-                    nr4.Text = "弱"
-            End Select
+            ' This changes the form: the base form is compared with the four noun boxes, and
+            ' each match gets the weak mark. It runs on every call.
+            If non = Nomen1.Text Then nr1.Text = "弱"
+            If non = Nomen2.Text Then nr2.Text = "弱"
+            If non = Nomen3.Text Then nr3.Text = "弱"
+            If non = Nomen4.Text Then nr4.Text = "弱"
             '统一格式为N(1),N(3),N(4),打入相关NN
             Select Case mnf
+                ' The plural is the first inflected form in manmsan: "Herr" gives "Herren".
                 Case "pl"
-                    non += temp & "n"
+                    non = manmsan(Array.IndexOf(manmasn, non))
                 Case "der"
                     Select Case NAD
                         Case "N"

@@ -173,7 +173,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Guesses the article from the noun's ending. Returns "d??" when no rule matches. Also writes
-    ''' the matched ending to the noend label whose text equals the word.
+    ''' the matched ending to each noend label whose text equals the word.
     ''' </summary>
     ' Rule files: a regular rule is "ending article", a special rule "article ending".
     Dim sfreg As String = "Data/reg.txt"
@@ -252,18 +252,12 @@ Partial Public Class Main
         Loop
         ' A leading "*" marks a guess from the regular ending list rather than the special list.
         If To_reg = True Then k = "*" & k
-        ' The padded word is compared, so a noun shorter than three letters matches no case and
-        ' its label is left unchanged.
-        Select Case Nonmen
-            Case Nomen1.Text
-                noend1.Text = k
-            Case Nomen2.Text
-                noend2.Text = k
-            Case Nomen3.Text
-                noend3.Text = k
-            Case Nomen4.Text
-                noend4.Text = k
-        End Select
+        ' The padded word is compared, so a noun shorter than three letters matches no box and
+        ' its label is left unchanged. Every box that holds the word gets the ending.
+        If Nonmen = Nomen1.Text Then noend1.Text = k
+        If Nonmen = Nomen2.Text Then noend2.Text = k
+        If Nonmen = Nomen3.Text Then noend3.Text = k
+        If Nonmen = Nomen4.Text Then noend4.Text = k
         FileClose(2)
         FileClose(1)
         Return out

@@ -29,6 +29,12 @@ Public Class AdjektivTests
         Assert.Equal("Das ist der rote grosse Apfel.", f.at1.Text)
         Assert.Equal("Ich habe einen roten grossen Apfel.", f.at2.Text)
         Assert.Equal("Bist du der Mann mit einem roten grossen Apfel?", f.at3.Text)
+        f.Plural4.Text = "Frauen"
+        f.go.PerformClick()
+        Assert.Equal("den roten grossen Frauen", f.a34.Text)
+        f.adj1.Text = ""
+        f.go.PerformClick()
+        Assert.Equal({"der Apfel", "den Frauen", "Ich habe einen Apfel."}, {f.a11.Text, f.a34.Text, f.at2.Text})
         f.Close()
     End Sub
 
@@ -62,11 +68,12 @@ Public Class AdjektivTests
     <Fact>
     Sub WeakNounIsMarked()
         Dim f = Page()
-        f.Nomen1.Text = "Herr"
+        f.Nomen1.Text = "Herr" : f.Plural1.Text = "Herren"
         f.go.PerformClick()
         Assert.Equal("der", f.der1.Text)
         Assert.Equal("弱", f.nr1.Text)
         Assert.Equal("den roten grossen Herrn", f.a21.Text)
+        Assert.Equal("den roten grossen Herren", f.a34.Text)
         f.Close()
     End Sub
 
