@@ -275,9 +275,12 @@ Partial Public Class Main
                 Else
                     verbp2 = "ge" + tempI + tempII + "t"
                 End If
+                ' An e-stem, as in uber7, takes -et: "arbeiten" gives "gearbeitet".
+                If tempII.EndsWith("t") Or tempII.EndsWith("d") Or tempII.EndsWith("tm") Or tempII.EndsWith("dm") Or tempII.EndsWith("fn") Then verbp2 = verbp2.Insert(verbp2.Length - 1, "e")
                 If tempII.Length > 2 Then
-                    ' A part 2 longer than two letters that ends in "er" never gets "ge".
-                    If tempII(tempII.Length - 1) = "r" And tempII(tempII.Length - 2) = "e" Then verbp2 = tempI + tempII + "t"
+                    ' A verb in -ieren never gets "ge": "studieren" gives "studiert", but "feiern"
+                    ' gives "gefeiert".
+                    If Verb.EndsWith("ieren") Then verbp2 = tempI + tempII + "t"
                 End If
             End If
         End If
