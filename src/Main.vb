@@ -43,10 +43,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub Index_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Index.Click
-        ' If the dialog is cancelled, FileName keeps this preset, so the current path is opened
-        ' again.
+        ' A cancelled dialog leaves the path box and the viewer as they are.
         OpenFileDialog1.FileName = Path.Text
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Path.Text = OpenFileDialog1.FileName
         open_Click(New Object, New EventArgs)
     End Sub

@@ -33,16 +33,21 @@ Public Class TabelleTests
     End Sub
 
     <Fact>
-    Sub BrowseCancelledOpensTheCurrentPath()
-        File.Delete("Data/Text/browse.txt")
+    Sub BrowsePicksAFileAndCancelOpensNothing()
+        Write("Data/Text/browse.txt", "Hallo")
         Dim f = Page()
-        f.Path.Text = "Data/Text/browse.txt"
+        Dim picked As String = Path.GetFullPath("Data/Text/browse.txt")
+        Assert.Equal(1, Window.Dialogs(Sub() f.Index.PerformClick(), Sub(d)
+                                                                        Dim all = d.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control).Concat({c})).ToList()
+                                                                        all.First(Function(c) c.Text = f.Path.Text).Text = picked
+                                                                        CType(all.First(Function(c) c.Text = "Open"), Button).PerformClick()
+                                                                    End Sub))
+        Assert.Equal(picked, f.Path.Text)
+        f.Path.Text = ""
         Dim shown As New List(Of String)
-        Assert.Equal(2, Window.Dialogs(Sub() f.Index.PerformClick(), Sub(d) shown.Add(d.GetType().Name)))
-        Assert.Equal({"DialogForm", "MessageBoxForm"}, shown)
-
-        Assert.Equal("Data/Text/browse.txt", f.Path.Text)
-        Assert.True(File.Exists("Data/Text/browse.txt"))
+        Assert.Equal(1, Window.Dialogs(Sub() f.Index.PerformClick(), Sub(d) shown.Add(d.GetType().Name)))
+        Assert.Equal({"DialogForm"}, shown)
+        Assert.Equal("", f.Path.Text)
         f.Close()
     End Sub
 
