@@ -265,7 +265,6 @@ Partial Public Class Main
             Next
             ' Without a matching entry the participle is built.
             If verbp2 = "" Then
-                verbp2 = ""
                 ' verbentrenn part 3 decides where "ge" goes: 1 puts it after the prefix, 2 leaves
                 ' it out, and anything else puts it in front.
                 If tempIII = 1 Then
@@ -275,13 +274,11 @@ Partial Public Class Main
                 Else
                     verbp2 = "ge" + tempI + tempII + "t"
                 End If
-                ' An e-stem, as in uber7, takes -et: "arbeiten" gives "gearbeitet".
-                If tempII.EndsWith("t") Or tempII.EndsWith("d") Or tempII.EndsWith("tm") Or tempII.EndsWith("dm") Or tempII.EndsWith("fn") Then verbp2 = verbp2.Insert(verbp2.Length - 1, "e")
-                If tempII.Length > 2 Then
-                    ' A verb in -ieren never gets "ge": "studieren" gives "studiert", but "feiern"
-                    ' gives "gefeiert".
-                    If Verb.EndsWith("ieren") Then verbp2 = tempI + tempII + "t"
-                End If
+                ' An e-stem takes -et: "arbeiten" gives "gearbeitet".
+                If eStamm(tempII) Then verbp2 = verbp2.Insert(verbp2.Length - 1, "e")
+                ' A verb in -ieren never gets "ge": "studieren" gives "studiert", but "feiern" gives
+                ' "gefeiert".
+                If Verb.EndsWith("ieren") Then verbp2 = tempI + tempII + "t"
             End If
         End If
 
@@ -296,6 +293,11 @@ Partial Public Class Main
 
     End Function
 
+    ' An e-stem ends in t or d, in m after t or d, or in n after f: arbeit-, find-, atm-, oeffn-.
+    Private Function eStamm(ByVal stamm As String) As Boolean
+        Return stamm.EndsWith("t") Or stamm.EndsWith("d") Or stamm.EndsWith("tm") Or stamm.EndsWith("dm") Or stamm.EndsWith("fn")
+    End Function
+
     Private Function uber7(ByVal verb As String, ByVal mode As Integer, ByVal person As Integer)
         '真正开始
         Dim findI, fin As Boolean
@@ -308,9 +310,7 @@ Partial Public Class Main
         uber7 = verb
         findI = False
         fin = False
-        ' An e-stem ends in t or d, in m after t or d, or in n after f: arbeit-, find-, atm-,
-        ' oeffn-.
-        If stamm.EndsWith("t") Or stamm.EndsWith("d") Or stamm.EndsWith("tm") Or stamm.EndsWith("dm") Or stamm.EndsWith("fn") Then
+        If eStamm(stamm) Then
             fin = 1
         End If
 
