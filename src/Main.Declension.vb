@@ -3,10 +3,10 @@ Partial Public Class Main
 
     '单元格输出
     Private Sub output(ByVal Non As String, ByVal Plu As String, ByVal nmf As String, ByVal Ad1 As String, ByVal Ad2 As String, ByVal Ad3 As String, ByVal BUO As Char)
-        ' With textcg False, rows are the cases N, A, D and G, and columns are der, das and die,
-        ' with the plural in column 4. With True the layout is transposed: rows are the genders
-        ' with the plural in row 4, and columns are the cases.
-        If Not textcg Then '如果是以单元格的方式输出
+        ' With transponiert False, rows are the cases N, A, D and G, and columns are der, das and
+        ' die, with the plural in column 4. With True the layout is transposed: rows are the
+        ' genders with the plural in row 4, and columns are the cases.
+        If Not transponiert Then '如果是以单元格的方式输出
             '输出阴性形式
             If Non <> "/" And Non <> "" Then '发出阴性名词,得到结果
                 ' nmf must be exactly "der", "das" or "die"; any other value writes no cell, but

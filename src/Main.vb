@@ -38,8 +38,7 @@ Partial Public Class Main
 
     Private Sub TabPage4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage4.Click
         Tryfile(sfhelp, shelp)
-        Dim enc As System.Text.Encoding = New System.Text.UTF8Encoding
-        Help.Text = FileIO.FileSystem.ReadAllText(sfhelp, enc)
+        Help.Text = FileIO.FileSystem.ReadAllText(sfhelp, New System.Text.UTF8Encoding)
     End Sub
 
     Private Sub Index_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Index.Click
@@ -61,15 +60,15 @@ Partial Public Class Main
     End Sub
 
     ' False: rows are the cases; True: rows are the genders (see output).
-    Dim textcg As Boolean
+    Dim transponiert As Boolean
 
     ''' <summary>
-    ''' Transposes the 5x5 grid: aXY swaps with aYX, and the diagonal stays put. textcg flips on
-    ''' each press to track the orientation.
+    ''' Transposes the 5x5 grid: aXY swaps with aYX, and the diagonal stays put. transponiert flips
+    ''' on each press to track the orientation.
     ''' </summary>
     Private Sub posbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles posbutt.Click
         Dim temp(25) As String
-        If textcg = False Then textcg = True Else textcg = False
+        transponiert = Not transponiert
         temp(2) = a10.Text : temp(3) = a20.Text : temp(4) = a30.Text : temp(5) = a40.Text
         temp(6) = a01.Text : temp(7) = a11.Text : temp(8) = a21.Text : temp(9) = a31.Text : temp(10) = a41.Text
         temp(11) = a02.Text : temp(12) = a12.Text : temp(13) = a22.Text : temp(14) = a32.Text : temp(15) = a42.Text
@@ -161,26 +160,25 @@ Partial Public Class Main
     ''' BUO is the letter of the button pressed: B, U or O.
     ''' </summary>
     Private Sub Transmain(ByVal BUO As Char)
-        Dim e As New EventArgs
         nr1.Text = "" : nr2.Text = "" : nr3.Text = "" : nr4.Text = ""
         ' Articles must be filled in before output reads der1..der4.
-        derbutt_Click(derbutt, e)
+        derbutt_Click(derbutt, New EventArgs)
         output(Nomen4.Text, Plural4.Text, der4.Text, adj1.Text, adj2.Text, adj3.Text, BUO)
         output(Nomen3.Text, Plural3.Text, der3.Text, adj1.Text, adj2.Text, adj3.Text, BUO)
         output(Nomen2.Text, Plural2.Text, der2.Text, adj1.Text, adj2.Text, adj3.Text, BUO)
         output(Nomen1.Text, Plural1.Text, der1.Text, adj1.Text, adj2.Text, adj3.Text, BUO)
     End Sub
-    ''' <summary>
-    ''' Guesses the article from the noun's ending. Returns "d??" when no rule matches. Also writes
-    ''' the matched ending to each noend label whose text equals the word.
-    ''' </summary>
     ' Rule files: a regular rule is "ending article", a special rule "article ending".
     Dim sfreg As String = "Data/reg.txt"
     Dim sfspe As String = "Data/spe.txt"
     Dim sreg As String = Join(New String() {"e die", "el der", "en der", "er der", "ig der", "ik die", "ei die", "or der", "um das", "ung die", "ion die", "tum das"}, vbCrLf)
     Dim sspe As String = Join(New String() {"die heit", "die keit", "die schaft", "die taet", "das chen", "das lein", "der ling", "das ment", "der ismus", "das Buch", "der Herr", "der Student", "der Mensch", "der Kollege", "der Name", "das Herz"}, vbCrLf)
 
-    Private Function Transnon(ByVal Nonmen As String) As String
+    ''' <summary>
+    ''' Guesses the article from the noun's ending. Returns "d??" when no rule matches. Also writes
+    ''' the matched ending to each noend label whose text equals the word.
+    ''' </summary>
+    Private Function Transnon(ByVal Nomen As String) As String
         Dim k, r, c As String
         Dim To_reg As Boolean = True
         Dim i, j As Integer
@@ -195,28 +193,28 @@ Partial Public Class Main
         FileOpen(2, sfspe, OpenMode.Input)
         ' Pads the word to at least three characters so the three-letter ending checks below never
         ' index before position 0.
-        If Nonmen.Length = 0 Then Nonmen = " " & Nonmen
-        If Nonmen.Length = 1 Then Nonmen = " " & Nonmen
-        If Nonmen.Length = 2 Then Nonmen = " " & Nonmen
+        If Nomen.Length = 0 Then Nomen = " " & Nomen
+        If Nomen.Length = 1 Then Nomen = " " & Nomen
+        If Nomen.Length = 2 Then Nomen = " " & Nomen
         ' Rule lines are an ending of 1 to 3 letters, one separator, then a 3-letter article, e.g.
         ' "ung die" has 7 characters: the ending is c(0..2) and the article is c(4..6). Every line
         ' is checked, so the last matching rule wins, not the longest.
         Do Until EOF(1)
             c = LineInput(1)
             If c.Length = 5 Then
-                If c(0) = Nonmen(Nonmen.Length - 1) Then
+                If c(0) = Nomen(Nomen.Length - 1) Then
                     out = c(2) & c(3) & c(4)
                     k = c(0)
                 End If
             End If
             If c.Length = 6 Then
-                If c(0) = Nonmen(Nonmen.Length - 2) And c(1) = Nonmen(Nonmen.Length - 1) Then
+                If c(0) = Nomen(Nomen.Length - 2) And c(1) = Nomen(Nomen.Length - 1) Then
                     out = c(3) & c(4) & c(5)
                     k = c(0) & c(1)
                 End If
             End If
             If c.Length = 7 Then
-                If c(0) = Nonmen(Nonmen.Length - 3) And c(1) = Nonmen(Nonmen.Length - 2) And c(2) = Nonmen(Nonmen.Length - 1) Then
+                If c(0) = Nomen(Nomen.Length - 3) And c(1) = Nomen(Nomen.Length - 2) And c(2) = Nomen(Nomen.Length - 1) Then
                     out = c(4) & c(5) & c(6)
                     k = c(0) & c(1) & c(2)
                 End If
@@ -233,9 +231,9 @@ Partial Public Class Main
                 Next
                 ' The ending must not be longer than the word; otherwise the index below would go
                 ' negative.
-                If Nonmen.Length + 1 > r.Length Then
+                If Nomen.Length + 1 > r.Length Then
                     For i = 0 To r.Length - 1
-                        If Not r(i) = Nonmen(i + Nonmen.Length - r.Length) Then o = False
+                        If Not r(i) = Nomen(i + Nomen.Length - r.Length) Then o = False
                     Next
                 Else
                     o = False
@@ -253,10 +251,10 @@ Partial Public Class Main
         If To_reg = True Then k = "*" & k
         ' The padded word is compared, so a noun shorter than three letters matches no box and
         ' its label is left unchanged. Every box that holds the word gets the ending.
-        If Nonmen = Nomen1.Text Then noend1.Text = k
-        If Nonmen = Nomen2.Text Then noend2.Text = k
-        If Nonmen = Nomen3.Text Then noend3.Text = k
-        If Nonmen = Nomen4.Text Then noend4.Text = k
+        If Nomen = Nomen1.Text Then noend1.Text = k
+        If Nomen = Nomen2.Text Then noend2.Text = k
+        If Nomen = Nomen3.Text Then noend3.Text = k
+        If Nomen = Nomen4.Text Then noend4.Text = k
         FileClose(2)
         FileClose(1)
         Return out
