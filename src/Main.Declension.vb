@@ -113,29 +113,29 @@ Partial Public Class Main
         ' Ad3. Each deeper If overwrites temp with a longer phrase, and adj3 is read only when
         ' adj2 is filled. If adj1 is empty or "/", the result is the article and the noun alone.
         If Not pltf Then '非阳性条件下
-            temp = Transadd(mnf, NAD, BUO) & Transnonmen(Non, mnf, NAD)
+            temp = Transadd(mnf, NAD, BUO) & TransNomen(Non, mnf, NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' Transadd returns either "" or an article that already ends in a space, so only
                 ' the adjectives and the noun need separators. For example, Mann, alt, der, N and
                 ' B give "der alte Mann".
-                temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transnonmen(Non, mnf, NAD)
+                temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & TransNomen(Non, mnf, NAD)
                 If adj2.Text <> "/" And adj2.Text <> "" Then
-                    temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transadj(Ad2, mnf, NAD, BUO) & " " & Transnonmen(Non, mnf, NAD)
+                    temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transadj(Ad2, mnf, NAD, BUO) & " " & TransNomen(Non, mnf, NAD)
                     If adj3.Text <> "/" And adj3.Text <> "" Then
-                        temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transadj(Ad2, mnf, NAD, BUO) & " " & Transadj(Ad3, mnf, NAD, BUO) & " " & Transnonmen(Non, mnf, NAD)
+                        temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transadj(Ad2, mnf, NAD, BUO) & " " & Transadj(Ad3, mnf, NAD, BUO) & " " & TransNomen(Non, mnf, NAD)
                     End If
                 End If
             End If
         Else
-            temp = Transadd("pl", NAD, BUO) & Transnonmen(Non, "pl", NAD)
+            temp = Transadd("pl", NAD, BUO) & TransNomen(Non, "pl", NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' The plural passes "pl" to all three helpers, so the gender in mnf has no effect
                 ' here.
-                temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transnonmen(Non, "pl", NAD)
+                temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & TransNomen(Non, "pl", NAD)
                 If adj2.Text <> "/" And adj2.Text <> "" Then
-                    temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transadj(Ad2, "pl", NAD, BUO) & " " & Transnonmen(Non, "pl", NAD)
+                    temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transadj(Ad2, "pl", NAD, BUO) & " " & TransNomen(Non, "pl", NAD)
                     If adj3.Text <> "/" And adj3.Text <> "" Then
-                        temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transadj(Ad2, "pl", NAD, BUO) & " " & Transadj(Ad3, "pl", NAD, BUO) & " " & Transnonmen(Non, "pl", NAD)
+                        temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transadj(Ad2, "pl", NAD, BUO) & " " & Transadj(Ad3, "pl", NAD, BUO) & " " & TransNomen(Non, "pl", NAD)
                     End If
                 End If
             End If
@@ -366,36 +366,34 @@ Partial Public Class Main
     End Function
 
     '加名词结尾
-    Private Function Transnonmen(ByVal non As String, ByVal mnf As String, ByVal NAD As Char) As String
-        ' Index i of manmsan holds an inflected form of index i of manmasn. Herr has two entries,
-        ' so both Herren and Herrn map back to it.
-        Dim manmasn() As String = {"Student", "Herr", "Herr", "Dozent", "Angestellte", "Mensch", "Biologe", "Kollege", "Gedanke", "Name", "Herz"}
-        Dim manmsan() As String = {"Studenten", "Herren", "Herrn", "Dozenten", "Angestellten", "Menschen", "Biologen", "Kollegen", "Gedanken", "Namen", "Herzen"}
+    Private Function TransNomen(ByVal non As String, ByVal mnf As String, ByVal NAD As Char) As String
+        ' Index i of schwacheFormen holds an inflected form of index i of schwacheNomen. Herr has
+        ' two entries, so both Herren and Herrn map back to it.
+        Dim schwacheNomen() As String = {"Student", "Herr", "Herr", "Dozent", "Angestellte", "Mensch", "Biologe", "Kollege", "Gedanke", "Name", "Herz"}
+        Dim schwacheFormen() As String = {"Studenten", "Herren", "Herrn", "Dozenten", "Angestellten", "Menschen", "Biologen", "Kollegen", "Gedanken", "Namen", "Herzen"}
         Dim temp As String = ""
-        Dim twenty As Boolean = False
-        'manmasn和manmsan是一组对应的转换表,前者为人名的第一格形式，后者为中间状态
-        'temp中为一范性人名转换码，twenty为一人名中间状态变量
-        'first循环用于查看目标中是否存在中间状态
-        For first = 0 To 10
+        Dim schwach As Boolean = False
+        'schwacheNomen和schwacheFormen是一组对应的转换表,前者为人名的第一格形式，后者为中间状态
+        'temp中为一范性人名转换码，schwach为一人名中间状态变量
+        '这个循环用于查看目标中是否存在中间状态
+        For I = 0 To schwacheNomen.Length - 1
             ' Order matters: an inflected entry is first mapped back to its base form, so the
-            ' check after it also flags it. For example, "Herrn" becomes "Herr" and sets twenty.
-            ' Both arrays must keep the same length and stay aligned by index, and the bound 10
-            ' must follow that length.
-            If non = manmsan(first) Then non = manmasn(first)
-            If non = manmasn(first) Then twenty = True
+            ' check after it also flags it. For example, "Herrn" becomes "Herr" and sets schwach.
+            ' Both arrays must keep the same length and stay aligned by index.
+            If non = schwacheFormen(I) Then non = schwacheNomen(I)
+            If non = schwacheNomen(I) Then schwach = True
         Next
         '下面是为待处理的人名非原序素加上非原序素中的n
         temp = "e"
-        Dim fir() As Char = {"a", "e", "i", "o", "u", "l", "r"}
-        For third = 0 To 6
+        Dim ohneE() As Char = {"a", "e", "i", "o", "u", "l", "r"}
+        For I = 0 To ohneE.Length - 1
             ' The noun must be non-empty because Chars(Length - 1) is read; output skips empty
             ' nouns before calling. A final vowel, l or r drops the linking e. "Herr" takes "n" to
-            ' give "Herrn", and "Student" takes "en" to give "Studenten". The bound 6 follows the
-            ' length of fir.
-            If non.Chars(non.Length - 1) = fir(third) Then temp = ""
+            ' give "Herrn", and "Student" takes "en" to give "Studenten".
+            If non.Chars(non.Length - 1) = ohneE(I) Then temp = ""
         Next
         '现在temp的值  "" 或 e,第一格除外,,，下面判断该名词是否是人名
-        If Not twenty Then
+        If Not schwach Then
             '如果不是人名就按照非序素变格规则走
             Select Case mnf
                 Case "pl"
@@ -418,9 +416,9 @@ Partial Public Class Main
             If non = Nomen4.Text Then nr4.Text = "弱"
             '统一格式为N(1),N(3),N(4),打入相关NN
             Select Case mnf
-                ' The plural is the first inflected form in manmsan: "Herr" gives "Herren".
+                ' The plural is the first inflected form in schwacheFormen: "Herr" gives "Herren".
                 Case "pl"
-                    non = manmsan(Array.IndexOf(manmasn, non))
+                    non = schwacheFormen(Array.IndexOf(schwacheNomen, non))
                 Case "der"
                     Select Case NAD
                         Case "N"
