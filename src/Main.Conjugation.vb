@@ -1,7 +1,6 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Dim s() As String
     Dim ur1() As String
     Dim ur2() As String
     Dim ur3() As String
@@ -30,8 +29,8 @@ Partial Public Class Main
         urk = zeilen.Length - 1
         ReDim ur1(urk), ur2(urk), ur3(urk), ur4(urk)
         For I As Integer = 0 To urk
-            s = Split(zeilen(I), " ")
-            ur1(I) = s(0) : ur2(I) = s(1) : ur3(I) = s(2) : ur4(I) = s(3)
+            Dim felder() As String = Split(zeilen(I), " ")
+            ur1(I) = felder(0) : ur2(I) = felder(1) : ur3(I) = felder(2) : ur4(I) = felder(3)
         Next
     End Sub
 
@@ -75,82 +74,82 @@ Partial Public Class Main
     Private Sub ubersatz(ByVal verb As String)
         uberall()
 
-        Dim verba, verbb As String
+        Dim hauptverb, finit As String
         Dim haben, werden As String
-        Dim verbende As String
-        Dim drs As Integer
+        Dim modalverb As String
+        Dim mode As Integer
         Dim passiver As String
-        Dim vorbearbeitung1 As String
-        Dim tempI As String
-        Dim tempII As String
-        Dim vorbearbeitung3 As Integer
-        verba = verb
+        Dim satzende As String
+        Dim vorsilbe As String
+        Dim rest As String
+        Dim art As Integer
+        hauptverb = verb
         passiver = ""
         haben = ""
         werden = ""
-        verbende = ""
-        drs = 0
-        vorbearbeitung1 = ""
-        verbb = ""
+        modalverb = ""
+        mode = 0
+        satzende = ""
+        finit = ""
         If vb11.Checked = True Then
-            drs = 1
+            mode = 1
         End If
         If vb12.Checked = True Then
-            drs = 2
+            mode = 2
         End If
 
         If vb21.Checked = True Then
 
-            drs = 1
+            mode = 1
             haben = "haben"
         End If
         If vb22.Checked = True Then
 
-            drs = 2
+            mode = 2
             haben = "haben"
         End If
 
         If vb31.Checked = True Then
 
-            drs = 3
+            mode = 3
         End If
         If vb32.Checked = True Then
 
-            drs = 4
+            mode = 4
         End If
 
         If vb41.Checked = True Then
 
-            drs = 3
+            mode = 3
             haben = "haben"
         End If
         If vb42.Checked = True Then
 
-            drs = 4
+            mode = 4
             haben = "haben"
         End If
 
         If vb51.Checked = True Then
 
-            drs = 1
+            mode = 1
             werden = "werden"
         End If
         If vb52.Checked = True Then
 
-            drs = 2
+            mode = 2
             werden = "werden"
         End If
 
 
         If vb61.Checked = True Then
 
-            drs = 1
+            mode = 1
             haben = "haben"
             werden = "werden"
         End If
         If vb62.Checked = True Then
 
-            drs = 2
+            mode = 2
             haben = "haben"
             werden = "werden"
         End If
@@ -164,13 +163,13 @@ Partial Public Class Main
             Case "状态被动态"
                 passiver = "sein"
         End Select
-        verbende = vcmdl.Text
+        modalverb = vcmdl.Text
 
         '如果有haben
         If haben = "haben" Then
-            ' With haben, verba becomes the participle of the main verb, and haben becomes the
+            ' With haben, hauptverb becomes the participle of the main verb, and haben becomes the
             ' auxiliary that verbp2 picks for it.
-            verba = verbp2(verb, 1)
+            hauptverb = verbp2(verb, 1)
             haben = verbp2(verb, 2)
             ' In a passive with a perfect auxiliary, passiver becomes the participle "worden" or
             ' "gewesen", and the auxiliary is then chosen for that participle.
@@ -188,59 +187,59 @@ Partial Public Class Main
         ' This only runs without haben, because the haben branch has already renamed "werden" and
         ' "sein" to "worden" and "gewesen".
         If passiver = "werden" Or passiver = "sein" Then
-            verba = verbp2(verb, 1)
+            hauptverb = verbp2(verb, 1)
 
         End If
-        verbb = verba
+        finit = hauptverb
         '——————————————————————————————————————————————————————————-合  并——————————————————
         If passiver <> "" Then
-            vorbearbeitung1 = verbb + " "
-            verbb = passiver
+            satzende = finit + " "
+            finit = passiver
         End If
         If haben <> "" Then
-            vorbearbeitung1 = vorbearbeitung1 + verbb + " "
-            verbb = haben
+            satzende = satzende + finit + " "
+            finit = haben
         End If
         If werden <> "" Then
-            vorbearbeitung1 = vorbearbeitung1 + verbb + " "
-            verbb = werden
+            satzende = satzende + finit + " "
+            finit = werden
         End If
-        If verbende <> "" Then
-            vorbearbeitung1 = vorbearbeitung1 + verbb + " "
-            verbb = verbende
+        If modalverb <> "" Then
+            satzende = satzende + finit + " "
+            finit = modalverb
         End If
 
-        tempI = verbentrenn(verb, 1)
-        tempII = verbentrenn(verb, 2)
-        vorbearbeitung3 = verbentrenn(verb, 3)
-        verbvor.Text = Choose(vorbearbeitung3 + 1, "", tempI & " 可分", tempI & " 不可分")
+        vorsilbe = verbentrenn(verb, 1)
+        rest = verbentrenn(verb, 2)
+        art = verbentrenn(verb, 3)
+        verbvor.Text = Choose(art + 1, "", vorsilbe & " 可分", vorsilbe & " 不可分")
         ' This only applies when no auxiliary or modal was added and verbentrenn reports a
-        ' separable split. Part 1 goes to vbend and part 2 gets its infinitive ending back. Part 2
-        ' needs at least two letters.
-        If vorbearbeitung1 = "" And vorbearbeitung3 = 1 Then
-            vorbearbeitung1 = tempI
-            ' If part 2 ends in e plus a letter other than e, only "n" is added ("xer" to "xern");
+        ' separable split. The prefix goes to vbend and the rest gets its infinitive ending back.
+        ' The rest needs at least two letters.
+        If satzende = "" And art = 1 Then
+            satzende = vorsilbe
+            ' If the rest ends in e plus a letter other than e, only "n" is added ("xer" to "xern");
             ' otherwise "en" is added.
-            If tempII(tempII.Length - 1) <> "e" And tempII(tempII.Length - 2) = "e" Then
-                verbb = tempII + "n"
+            If rest(rest.Length - 1) <> "e" And rest(rest.Length - 2) = "e" Then
+                finit = rest + "n"
             Else
-                verbb = tempII + "en"
+                finit = rest + "en"
             End If
         End If
-        vbend.Text = vorbearbeitung1
+        vbend.Text = satzende
         ' The match is exact, so a capitalised or padded verb is not flagged.
         If verb = "sein" Or verb = "werden" Or verb = "sein" Or verb = "heissen" Or verb = "scheinen" Or verb = "bleiben" Then
             verbhelfen.Text = "系动词"
         Else
             verbhelfen.Text = ""
         End If
-        vv1.Text = uber7(verbb, drs, 1)
-        vv2.Text = uber7(verbb, drs, 2)
-        vv3.Text = uber7(verbb, drs, 3)
-        vv4.Text = uber7(verbb, drs, 4)
-        vv5.Text = uber7(verbb, drs, 5)
-        vv6.Text = uber7(verbb, drs, 4)
-        vv7.Text = uber7(verbb, drs, 4)
+        vv1.Text = uber7(finit, mode, 1)
+        vv2.Text = uber7(finit, mode, 2)
+        vv3.Text = uber7(finit, mode, 3)
+        vv4.Text = uber7(finit, mode, 4)
+        vv5.Text = uber7(finit, mode, 5)
+        vv6.Text = uber7(finit, mode, 4)
+        vv7.Text = uber7(finit, mode, 4)
     End Sub
 
 
@@ -249,12 +248,12 @@ Partial Public Class Main
     ''' Verb unchanged.
     ''' </summary>
     Private Function verbp2(ByVal Verb As String, ByVal mode As Integer)
-        Dim tempI As String
-        Dim tempII As String
-        Dim tempIII As Integer
-        tempI = verbentrenn(Verb, 1)
-        tempII = verbentrenn(Verb, 2)
-        tempIII = verbentrenn(Verb, 3)
+        Dim vorsilbe As String
+        Dim rest As String
+        Dim art As Integer
+        vorsilbe = verbentrenn(Verb, 1)
+        rest = verbentrenn(Verb, 2)
+        art = verbentrenn(Verb, 3)
         verbp2 = Verb
         If mode = 1 Then
             ' ur1 and ur4 must have at least urk+1 entries. If several entries match, the last one
@@ -267,18 +266,18 @@ Partial Public Class Main
             If verbp2 = "" Then
                 ' verbentrenn part 3 decides where "ge" goes: 1 puts it after the prefix, 2 leaves
                 ' it out, and anything else puts it in front.
-                If tempIII = 1 Then
-                    verbp2 = tempI + "ge" + tempII + "t"
-                ElseIf tempIII = 2 Then
-                    verbp2 = tempI + tempII + "t"
+                If art = 1 Then
+                    verbp2 = vorsilbe + "ge" + rest + "t"
+                ElseIf art = 2 Then
+                    verbp2 = vorsilbe + rest + "t"
                 Else
-                    verbp2 = "ge" + tempI + tempII + "t"
+                    verbp2 = "ge" + vorsilbe + rest + "t"
                 End If
                 ' An e-stem takes -et: "arbeiten" gives "gearbeitet".
-                If eStamm(tempII) Then verbp2 = verbp2.Insert(verbp2.Length - 1, "e")
+                If eStamm(rest) Then verbp2 = verbp2.Insert(verbp2.Length - 1, "e")
                 ' A verb in -ieren never gets "ge": "studieren" gives "studiert", but "feiern" gives
                 ' "gefeiert".
-                If Verb.EndsWith("ieren") Then verbp2 = tempI + tempII + "t"
+                If Verb.EndsWith("ieren") Then verbp2 = vorsilbe + rest + "t"
             End If
         End If
 
@@ -299,27 +298,25 @@ Partial Public Class Main
     End Function
 
     Private Function uber7(ByVal verb As String, ByVal mode As Integer, ByVal person As Integer)
-        '真正开始
-        Dim findI, fin As Boolean
-        Dim vt1i, vt2i As Object
-        Dim tempII As Integer
+        Dim inTabelle, istEStamm As Boolean
+        Dim erForm, praetForm As String
         Dim eigen, praet As String
         Dim schwach As Boolean
         ' uber7in leaves person 1 of mode 5 with the bare stem: "machen" gives "mach".
         Dim stamm As String = uber7in(verb, 5, 1)
         uber7 = verb
-        findI = False
-        fin = False
+        inTabelle = False
+        istEStamm = False
         If eStamm(stamm) Then
-            fin = 1
+            istEStamm = True
         End If
 
-        ' Again the last matching row of ur1 supplies vt1i and vt2i.
+        ' Again the last matching row of ur1 supplies erForm and praetForm.
         For I As Integer = 0 To urk
             If verb = ur1(I) Then
-                vt1i = ur2(I)
-                vt2i = ur3(I)
-                findI = 1
+                erForm = ur2(I)
+                praetForm = ur3(I)
+                inTabelle = True
             End If
         Next
 
@@ -339,13 +336,13 @@ Partial Public Class Main
                         ' final t builds ich, du and er on that form (muss, musst, muss); another
                         ' takes its er-form for er and builds du from it (faehrt, faehrst).
                         If person = 4 Then
-                        ElseIf findI AndAlso Not vt1i.EndsWith("t") And person < 4 Then
-                            uber7 = uber7in(vt1i & "en", 5, person)
-                        ElseIf findI And person = 3 Then
-                            uber7 = vt1i
-                        ElseIf findI And person = 2 Then
-                            uber7 = uber7in(vt1i.Substring(0, vt1i.Length - 1) & "en", 5, 2)
-                        ElseIf fin And person > 1 Then
+                        ElseIf inTabelle AndAlso Not erForm.EndsWith("t") And person < 4 Then
+                            uber7 = uber7in(erForm & "en", 5, person)
+                        ElseIf inTabelle And person = 3 Then
+                            uber7 = erForm
+                        ElseIf inTabelle And person = 2 Then
+                            uber7 = uber7in(erForm.Substring(0, erForm.Length - 1) & "en", 5, 2)
+                        ElseIf istEStamm And person > 1 Then
                             ' An e-stem takes -est in du and -et in er and ihr.
                             uber7 = uber7in(verb, 4, IIf(person = 2, 2, 5))
                         Else
@@ -356,12 +353,12 @@ Partial Public Class Main
                     Case 3, 4
                         ' The preterite comes from the table, else from the stem and -te (-ete after
                         ' an e-stem). One ending in e is weak and loses that e here.
-                        If findI Then praet = vt2i Else praet = stamm & IIf(fin, "ete", "te")
+                        If inTabelle Then praet = praetForm Else praet = stamm & IIf(istEStamm, "ete", "te")
                         schwach = praet.EndsWith("e")
                         If schwach Then praet = praet.Substring(0, praet.Length - 1)
                         ' Konjunktiv II puts the umlaut on the first a, o or u of a strong table
                         ' preterite, and of a weak one only where the infinitive has an umlaut.
-                        If mode = 4 And findI And (Not schwach Or InStr(verb, "ae") + InStr(verb, "oe") + InStr(verb, "ue") > 0) Then
+                        If mode = 4 And inTabelle And (Not schwach Or InStr(verb, "ae") + InStr(verb, "oe") + InStr(verb, "ue") > 0) Then
                             For I As Integer = 0 To praet.Length - 1
                                 If praet(I) = "a" Or praet(I) = "o" Or praet(I) = "u" Then
                                     praet = praet.Insert(I + 1, "e")
@@ -385,25 +382,25 @@ Partial Public Class Main
     End Function
 
     Private Function uber7in(ByVal verb As String, ByVal mode As Integer, ByVal person As Integer)
-        Dim tempII As Integer
+        Dim I As Integer
         Dim verbw As String
-        Dim ee As String
+        Dim duEndung As String
         '没涉及到的所有陈述语气提问 祈使
         uber7in = verb
         verbw = ""
         ' verbw is verb without its last two characters, plus the second-to-last one unless it is
         ' "e". For example, "machen" gives "mach", "wandern" gives "wander" and "tun" gives "tu".
         ' verb needs at least two characters.
-        For tempII = 0 To verb.Length - 3
-            verbw = verbw + verb(tempII)
+        For I = 0 To verb.Length - 3
+            verbw = verbw + verb(I)
         Next
         If verb(verb.Length - 2) <> "e" Then verbw = verbw + verb(verb.Length - 2)
         ' A stem ending in s or z takes "t" in person 2 instead of "st", so "reisen" gives
         ' "reist".
         If verbw(verbw.Length - 1) = "s" Or verbw(verbw.Length - 1) = "z" Then
-            ee = "t"
+            duEndung = "t"
         Else
-            ee = "st"
+            duEndung = "st"
         End If
 
         Select Case mode
@@ -412,7 +409,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw + "e"
                     Case 2
-                        verb = verbw + ee
+                        verb = verbw + duEndung
                     Case 3
                         verb = verbw + "t"
                     Case 4
@@ -425,7 +422,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw + "e"
                     Case 2
-                        verb = verbw + ee
+                        verb = verbw + duEndung
                     Case 3
                         verb = verbw + "t"
                     Case 4
@@ -438,7 +435,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw + "e"
                     Case 2
-                        verb = verbw + ee
+                        verb = verbw + duEndung
                     Case 3
                         verb = verbw + "e"
                     Case 4
@@ -466,7 +463,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw
                     Case 2
-                        verb = verbw + ee
+                        verb = verbw + duEndung
                     Case 3
                         verb = verbw
                     Case 4
@@ -479,7 +476,7 @@ Partial Public Class Main
                     Case 1
                         verb = verbw
                     Case 2
-                        verb = verbw + ee
+                        verb = verbw + duEndung
                     Case 3
                         verb = verbw
                     Case 4
