@@ -7,8 +7,8 @@ Partial Public Class Main
         ' die, with the plural in column 4. With True the layout is transposed: rows are the
         ' genders with the plural in row 4, and columns are the cases.
         If Not transponiert Then '如果是以单元格的方式输出
-            '输出阴性形式
-            If Non <> "/" And Non <> "" Then '发出阴性名词,得到结果
+            '输出单数形式
+            If Non <> "/" And Non <> "" Then '发出单数名词,得到结果
                 ' nmf must be exactly "der", "das" or "die"; any other value writes no cell, but
                 ' the example sentences still run.
                 Select Case nmf
@@ -36,7 +36,7 @@ Partial Public Class Main
                 at2.Text = "Ich habe " & Trans(Non, Ad1, Ad2, Ad3, nmf, "A", "U", False) & "."
                 at3.Text = "Bist du der Mann mit " & Trans(Non, Ad1, Ad2, Ad3, nmf, "D", "U", False) & "?"
             End If
-            '输出阳性形式
+            '输出复数形式
             If Plu <> "/" And Plu <> "" Then
                 ' In this layout the plural always fills column 4 whatever the gender, because
                 ' Trans replaces the gender with "pl" when pltf is True.
@@ -59,8 +59,8 @@ Partial Public Class Main
                 End Select
             End If
         Else   '如果以列为方式输出
-            '输出阴性形式
-            If Non <> "/" And Non <> "" Then '发出阴性名词,得到结果
+            '输出单数形式
+            If Non <> "/" And Non <> "" Then '发出单数名词,得到结果
                 Select Case nmf
                     Case "der"
                         a11.Text = Trans(Non, Ad1, Ad2, Ad3, nmf, "N", BUO, False)
@@ -83,7 +83,7 @@ Partial Public Class Main
                 at2.Text = "Ich habe " & Trans(Non, Ad1, Ad2, Ad3, nmf, "A", "U", False) & "."
                 at3.Text = "Bist du der Mann mit " & Trans(Non, Ad1, Ad2, Ad3, nmf, "D", "U", False) & "?"
             End If
-            '输出阳性形式
+            '输出复数形式
             If Plu <> "/" And Plu <> "" Then
                 Select Case nmf
                     Case "der"
@@ -112,7 +112,7 @@ Partial Public Class Main
         ' The number of adjectives comes from the form fields adj1, adj2 and adj3, not from Ad1 to
         ' Ad3. Each deeper If overwrites temp with a longer phrase, and adj3 is read only when
         ' adj2 is filled. If adj1 is empty or "/", the result is the article and the noun alone.
-        If Not pltf Then '非阳性条件下
+        If Not pltf Then '非复数条件下
             temp = Transadd(mnf, NAD, BUO) & TransNomen(Non, mnf, NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' Transadd returns either "" or an article that already ends in a space, so only
