@@ -1,5 +1,4 @@
 Partial Public Class Main
-    Inherits System.Windows.Forms.Form
 
     Dim ur1() As String
     Dim ur2() As String

@@ -1,5 +1,4 @@
 Partial Public Class Main
-    Inherits System.Windows.Forms.Form
 
     '单元格输出
     Private Sub output(ByVal Non As String, ByVal Plu As String, ByVal nmf As String, ByVal Ad1 As String, ByVal Ad2 As String, ByVal Ad3 As String, ByVal BUO As Char)

@@ -1,5 +1,4 @@
 Partial Public Class Main
-    Inherits System.Windows.Forms.Form
 #Region " Windows-Form-Designer generierter Code "
 
     Friend WithEvents vb52 As System.Windows.Forms.RadioButton
