@@ -112,7 +112,6 @@ Partial Public Class Main
         ' Ad3. Each deeper If overwrites temp with a longer phrase, and adj3 is read only when
         ' adj2 is filled. If adj1 is empty or "/", the result is the article and the noun alone.
         If Not pltf Then '非复数条件下
-            temp = Transadd(mnf, NAD, BUO) & TransNomen(Non, mnf, NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' Transadd returns either "" or an article that already ends in a space, so only
                 ' the adjectives and the noun need separators. For example, Mann, alt, der, N and
@@ -124,9 +123,10 @@ Partial Public Class Main
                         temp = Transadd(mnf, NAD, BUO) & Transadj(Ad1, mnf, NAD, BUO) & " " & Transadj(Ad2, mnf, NAD, BUO) & " " & Transadj(Ad3, mnf, NAD, BUO) & " " & TransNomen(Non, mnf, NAD)
                     End If
                 End If
+            Else
+                temp = Transadd(mnf, NAD, BUO) & TransNomen(Non, mnf, NAD)
             End If
         Else
-            temp = Transadd("pl", NAD, BUO) & TransNomen(Non, "pl", NAD)
             If adj1.Text <> "/" And adj1.Text <> "" Then
                 ' The plural passes "pl" to all three helpers, so the gender in mnf has no effect
                 ' here.
@@ -137,6 +137,8 @@ Partial Public Class Main
                         temp = Transadd("pl", NAD, BUO) & Transadj(Ad1, "pl", NAD, BUO) & " " & Transadj(Ad2, "pl", NAD, BUO) & " " & Transadj(Ad3, "pl", NAD, BUO) & " " & TransNomen(Non, "pl", NAD)
                     End If
                 End If
+            Else
+                temp = Transadd("pl", NAD, BUO) & TransNomen(Non, "pl", NAD)
             End If
         End If
         Return temp
