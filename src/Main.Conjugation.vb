@@ -305,10 +305,7 @@ Partial Public Class Main
         Dim stamm As String = uber7in(verb, 5, 1)
         uber7 = verb
         inTabelle = False
-        istEStamm = False
-        If eStamm(stamm) Then
-            istEStamm = True
-        End If
+        istEStamm = eStamm(stamm)
 
         ' Again the last matching row of ur1 supplies erForm and praetForm.
         For I As Integer = 0 To urk
